@@ -78,5 +78,147 @@ Partial Public Class nhap
 
     End Sub
 
+    Private Sub First_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles First.Click
+        CurrentRow = 0
+        ShowData(CurrentRow)
+    End Sub
+
+    Private Sub Previous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Previous.Click
+        If CurrentRow > 0 Then CurrentRow = CurrentRow - 1
+        ShowData(CurrentRow)
+    End Sub
+
+    Private Sub Forward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Forward.Click
+        If CurrentRow < ds.Tables(_bang).Rows.Count - 1 Then CurrentRow = CurrentRow + 1
+        ShowData(CurrentRow)
+    End Sub
+
+    Private Sub Last_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Last.Click
+        CurrentRow = ds.Tables(_bang).Rows.Count - 1
+        ShowData(CurrentRow)
+    End Sub
+
+    Private Sub Bthem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bthem.Click
+        ' The empty tid marks a record that has no id yet, so Ghi inserts it.
+        dv.Text = ""
+        tid.Text = ""
+        For i As Integer = 1 To _sltruong
+            Controls("textbox" & i.ToString).Text = ""
+        Next
+        bgmoi = True
+    End Sub
+
+    Private Sub Bghi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bghi.Click
+        Dim lenh As String
+        Dim cmd As OleDbCommand
+        If tid.Text = Nothing Then
+            lenh = "insert into " & _bang & " (dv"
+            For i As Integer = 1 To _sltruong
+                lenh = lenh & ",d" & i.ToString
+            Next
+            lenh = lenh & ") values (?" & Replace(Space(_sltruong), " ", ",?") & ")"
+        Else
+            lenh = "update " & _bang & " set dv=?"
+            For i As Integer = 1 To _sltruong
+                lenh = lenh & ",d" & i.ToString & "=?"
+            Next
+            lenh = lenh & " where id=?"
+        End If
+        cmd = New OleDbCommand(lenh, con)
+        cmd.Parameters.AddWithValue("dv", dv.Text)
+        For i As Integer = 1 To _sltruong
+            ' An empty box is stored as NULL, which ShowData shows as an empty box again.
+            If Controls("textbox" & i.ToString).Text = "" Then
+                cmd.Parameters.AddWithValue("d" & i.ToString, DBNull.Value)
+            Else
+                cmd.Parameters.AddWithValue("d" & i.ToString, Val(Controls("textbox" & i.ToString).Text))
+            End If
+        Next
+        If tid.Text <> Nothing Then cmd.Parameters.AddWithValue("id", tid.Text)
+        con.Open()
+        cmd.ExecuteNonQuery()
+        cmd.Dispose()
+        LoadData()
+        con.Close()
+        ' A new record is the last row once the table is read again.
+        If tid.Text = Nothing Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
+        bgmoi = False
+        ShowData(CurrentRow)
+    End Sub
+
+    Private Sub Bxoa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bxoa.Click
+        If tid.Text = Nothing Then Exit Sub
+        XoaDong(tid.Text)
+        If CurrentRow >= ds.Tables(_bang).Rows.Count Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
+        ShowData(CurrentRow)
+    End Sub
+
+    Private Sub Bshowdata_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bshowdata.Click
+        dluoi.DataSource = ds.Tables(_bang)
+        thung.Visible = True
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' Only the list is filtered; the record view still walks every row of the table.
+        If ldv.Text = "" Then
+            ds.Tables(_bang).DefaultView.RowFilter = ""
+        Else
+            ds.Tables(_bang).DefaultView.RowFilter = "dv like '" & Replace(ldv.Text, "'", "''") & "*'"
+        End If
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim DA As New OleDbDataAdapter(msql, con)
+        Dim CB As New OleDbCommandBuilder(DA)
+        ' An edit still open in a cell is ended first, so that it is saved too.
+        dluoi.EndEdit()
+        BindingContext(ds.Tables(_bang)).EndCurrentEdit()
+        con.Open()
+        DA.Update(ds.Tables(_bang))
+        ' Rows added in the grid get their ids from the data file.
+        LoadData()
+        con.Close()
+        CB.Dispose()
+        DA.Dispose()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If dluoi.CurrentRow Is Nothing OrElse dluoi.CurrentRow.IsNewRow Then Exit Sub
+        XoaDong(dluoi.CurrentRow.Cells("id").Value)
+    End Sub
+
+    Private Sub bthungt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bthungt.Click
+        thung.Visible = False
+        If CurrentRow >= ds.Tables(_bang).Rows.Count Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
+        ShowData(CurrentRow)
+    End Sub
+
+    Private Sub txt_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+        ' Number boxes take digits, the decimal point and editing keys such as Backspace.
+        If Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or Char.IsControl(e.KeyChar)) Then e.Handled = True
+    End Sub
+
+    Private Sub LoadData()
+        ' ds lives as long as the form and Fill appends, so the table is cleared before it is read
+        ' again with the select that nhap_Load built. The grid lets go of the table meanwhile:
+        ' bound through the reload, it keeps showing the emptied list.
+        Dim DA As New OleDbDataAdapter(msql, con)
+        dluoi.DataSource = Nothing
+        ds.Tables(_bang).Clear()
+        DA.Fill(ds, _bang)
+        DA.Dispose()
+        dluoi.DataSource = ds.Tables(_bang)
+    End Sub
+
+    Private Sub XoaDong(ByVal id As Object)
+        Dim cmd As New OleDbCommand("delete from " & _bang & " where id=?", con)
+        cmd.Parameters.AddWithValue("id", id)
+        con.Open()
+        cmd.ExecuteNonQuery()
+        cmd.Dispose()
+        LoadData()
+        con.Close()
+    End Sub
+
 
 End Class
