@@ -1,6 +1,7 @@
 Public Class ListTests
     Const Ba As String = "insert into hdb20 (dv,d1,d2) values ('001',1.5,2),('002',3,null),('101',5,6);"
 
+    ''' <summary>The rows that the grid lists, as "dv:d1".</summary>
     Function Luoi(ByVal f As nhap) As String
         Dim thay As String = ""
         For Each r As DataGridViewRow In f.dluoi.Rows
