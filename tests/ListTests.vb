@@ -25,7 +25,7 @@ Public Class ListTests
     Public Sub LocKeepsTheUnitCodesThatBeginWithTheFilter()
         Dim f As nhap = MoForm("hdb20", 2, Ba)
         f.Bshowdata.PerformClick()
-        f.ldv.Text = "00"
+        f.ldv.Text = "0"
         f.Button1.PerformClick()
         Assert.Equal("001:1.5 002:3 ", Luoi(f))
         f.ldv.Text = ""
