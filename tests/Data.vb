@@ -37,6 +37,7 @@ Friend Module Data
         Return Doc("select group_concat(r, ' ') from (select dv||':'||ifnull(d1,'')||':'||ifnull(d2,'') r from hdb20 order by id)")
     End Function
 
+    ''' <summary>Number box TextBox i of the form.</summary>
     Function Hop(ByVal f As nhap, ByVal i As Integer) As TextBox
         Return CType(f.Controls("TextBox" & i), TextBox)
     End Function

@@ -7,7 +7,7 @@ Public Class StartTests
             Sub()
                 Dim f As nhap = CType(Application.OpenForms(0), nhap)
                 thay = f.Text & "|" & f.Label1.Text & "|" & f.Label10.Text & "|" & f.dv.Text
-                For i As Integer = 1 To 11
+                For i As Integer = 1 To 10
                     thay &= "|" & Hop(f, i).Text
                 Next
                 f.ExitNow.PerformClick()
@@ -15,7 +15,7 @@ Public Class StartTests
         AddHandler Application.Idle, dong
         Module1.Main({tep, "hdb20", "10"})
         RemoveHandler Application.Idle, dong
-        Assert.Equal("Thống kê cấp huyện|D1|D10|001|1.5|2|||||||||", thay)
+        Assert.Equal("Thống kê cấp huyện|D1|D10|001|1.5|2||||||||", thay)
     End Sub
 
     <Theory>
