@@ -159,12 +159,15 @@ Partial Public Class nhap
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Only the list is filtered; the record view still walks every row of the table.
+        ' Only the list is filtered; the record view still walks every row of the table. The grid
+        ' lets go of the table while the filter changes, as in LoadData.
+        dluoi.DataSource = Nothing
         If ldv.Text = "" Then
             ds.Tables(_bang).DefaultView.RowFilter = ""
         Else
             ds.Tables(_bang).DefaultView.RowFilter = "dv like '" & Replace(ldv.Text, "'", "''") & "*'"
         End If
+        dluoi.DataSource = ds.Tables(_bang)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

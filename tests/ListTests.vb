@@ -28,6 +28,9 @@ Public Class ListTests
         f.ldv.Text = "0"
         f.Button1.PerformClick()
         Assert.Equal("001:1.5 002:3 ", Luoi(f))
+        f.ldv.Text = "9"
+        f.Button1.PerformClick()
+        Assert.Equal("", Luoi(f))
         f.ldv.Text = ""
         f.Button1.PerformClick()
         Assert.Equal("001:1.5 002:3 101:5 ", Luoi(f))
