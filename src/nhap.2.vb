@@ -49,8 +49,9 @@ Partial Public Class nhap
                 dv.Text = ds.Tables(_bang).Rows(vitri).Item("dv").ToString
                 tid.Text = ds.Tables(_bang).Rows(vitri).Item("id").ToString
                 For i As Integer = 1 To _sltruong
-                    ' A DBNull value becomes "" through ToString.
-                    Controls("textbox" & i.ToString).Text = ds.Tables(_bang).Rows(vitri).Item("d" & i.ToString).ToString
+                    ' Numbers are shown with the decimal point that Ghi reads back through Val, whatever
+                    ' the culture. A DBNull value becomes "".
+                    Controls("textbox" & i.ToString).Text = Convert.ToString(ds.Tables(_bang).Rows(vitri).Item("d" & i.ToString), Globalization.CultureInfo.InvariantCulture)
                 Next
             Catch ex As Exception
             End Try
@@ -136,10 +137,14 @@ Partial Public Class nhap
         Next
         If tid.Text <> Nothing Then cmd.Parameters.AddWithValue("id", tid.Text)
         con.Open()
-        cmd.ExecuteNonQuery()
-        cmd.Dispose()
-        LoadData()
-        con.Close()
+        ' A command that fails still closes the connection, or every later Open would fail too.
+        Try
+            cmd.ExecuteNonQuery()
+            cmd.Dispose()
+            LoadData()
+        Finally
+            con.Close()
+        End Try
         ' A new record is the last row once the table is read again.
         If tid.Text = Nothing Then CurrentRow = ds.Tables(_bang).Rows.Count - 1
         bgmoi = False
@@ -177,10 +182,13 @@ Partial Public Class nhap
         dluoi.EndEdit()
         BindingContext(ds.Tables(_bang)).EndCurrentEdit()
         con.Open()
-        DA.Update(ds.Tables(_bang))
-        ' Rows added in the grid get their ids from the data file.
-        LoadData()
-        con.Close()
+        Try
+            DA.Update(ds.Tables(_bang))
+            ' Rows added in the grid get their ids from the data file.
+            LoadData()
+        Finally
+            con.Close()
+        End Try
         CB.Dispose()
         DA.Dispose()
     End Sub
@@ -217,10 +225,13 @@ Partial Public Class nhap
         Dim cmd As New OleDbCommand("delete from " & _bang & " where id=?", con)
         cmd.Parameters.AddWithValue("id", id)
         con.Open()
-        cmd.ExecuteNonQuery()
-        cmd.Dispose()
-        LoadData()
-        con.Close()
+        Try
+            cmd.ExecuteNonQuery()
+            cmd.Dispose()
+            LoadData()
+        Finally
+            con.Close()
+        End Try
     End Sub
 
 

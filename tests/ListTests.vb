@@ -47,6 +47,12 @@ Public Class ListTests
         f.Button2.PerformClick()
         Assert.Equal("001:1.5:2.0 002:3.0:8.0 101:5.0:6.0", Bang())
         Assert.Equal("001:1.5 002:3 101:5 ", Luoi(f))
+        ' An id that another row holds is refused, and the data file still takes what comes next.
+        f.dluoi.Rows(1).Cells("id").Value = 1
+        Assert.ThrowsAny(Of Exception)(Sub() f.Button2.PerformClick())
+        f.dluoi.CurrentCell = f.dluoi.Rows(0).Cells("dv")
+        f.Button3.PerformClick()
+        Assert.Equal("002:3.0:8.0 101:5.0:6.0", Bang())
         f.Close()
     End Sub
 

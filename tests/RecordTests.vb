@@ -37,16 +37,26 @@ Public Class RecordTests
 
     <Fact>
     Public Sub GhiUpdatesTheShownRow()
-        Dim f As nhap = MoForm("hdb20", 2, Ba)
-        f.Forward.PerformClick()
-        Go(Hop(f, 1), "9")
-        Go(Hop(f, 2), "8.5")
-        f.Bghi.PerformClick()
-        Go(Hop(f, 2), "")
-        f.Bghi.PerformClick()
-        Assert.Equal("001:1.5:2.0 002:9.0: 003:5.0:6.0", Bang())
-        Assert.Equal("002|9", f.dv.Text & "|" & Hop(f, 1).Text)
-        f.Close()
+        ' Under vi-VN the decimal mark is a comma; the record shows and saves 1.5 all the same.
+        Dim vanhoa As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("vi-VN")
+        Try
+            Dim f As nhap = MoForm("hdb20", 2, Ba)
+            f.Forward.PerformClick()
+            Go(Hop(f, 1), "9")
+            Go(Hop(f, 2), "8.5")
+            f.Bghi.PerformClick()
+            Go(Hop(f, 2), "")
+            f.Bghi.PerformClick()
+            Assert.Equal("001:1.5:2.0 002:9.0: 003:5.0:6.0", Bang())
+            Assert.Equal("002|9", f.dv.Text & "|" & Hop(f, 1).Text)
+            f.First.PerformClick()
+            f.Bghi.PerformClick()
+            Assert.Equal("001:1.5:2.0 002:9.0: 003:5.0:6.0", Bang())
+            f.Close()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = vanhoa
+        End Try
     End Sub
 
     <Fact>
