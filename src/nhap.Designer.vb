@@ -147,12 +147,12 @@ Partial Class nhap
         Me.TextBox64 = New System.Windows.Forms.TextBox()
         Me.Label64 = New System.Windows.Forms.Label()
         Me.thung = New System.Windows.Forms.Panel()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Bxoadong = New System.Windows.Forms.Button()
+        Me.Bghilai = New System.Windows.Forms.Button()
         Me.tid = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Bloc = New System.Windows.Forms.Button()
         Me.ldv = New System.Windows.Forms.TextBox()
-        Me.Label65 = New System.Windows.Forms.Label()
+        Me.Lmadv = New System.Windows.Forms.Label()
         Me.bthungt = New System.Windows.Forms.Button()
         Me.dluoi = New System.Windows.Forms.DataGridView()
         Me.thung.SuspendLayout()
@@ -1434,12 +1434,12 @@ Partial Class nhap
         Me.thung.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.thung.Controls.Add(Me.Button3)
-        Me.thung.Controls.Add(Me.Button2)
+        Me.thung.Controls.Add(Me.Bxoadong)
+        Me.thung.Controls.Add(Me.Bghilai)
         Me.thung.Controls.Add(Me.tid)
-        Me.thung.Controls.Add(Me.Button1)
+        Me.thung.Controls.Add(Me.Bloc)
         Me.thung.Controls.Add(Me.ldv)
-        Me.thung.Controls.Add(Me.Label65)
+        Me.thung.Controls.Add(Me.Lmadv)
         Me.thung.Controls.Add(Me.bthungt)
         Me.thung.Controls.Add(Me.dluoi)
         Me.thung.Location = New System.Drawing.Point(1, 4)
@@ -1449,25 +1449,25 @@ Partial Class nhap
         Me.thung.TabIndex = 192
         Me.thung.Visible = False
         '
-        'Button3
+        'Bxoadong
         '
-        Me.Button3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button3.Location = New System.Drawing.Point(327, 385)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(75, 23)
-        Me.Button3.TabIndex = 193
-        Me.Button3.Text = "Xóa"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.Bxoadong.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Bxoadong.Location = New System.Drawing.Point(327, 385)
+        Me.Bxoadong.Name = "Bxoadong"
+        Me.Bxoadong.Size = New System.Drawing.Size(75, 23)
+        Me.Bxoadong.TabIndex = 193
+        Me.Bxoadong.Text = "Xóa"
+        Me.Bxoadong.UseVisualStyleBackColor = True
         '
-        'Button2
+        'Bghilai
         '
-        Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button2.Location = New System.Drawing.Point(463, 386)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 192
-        Me.Button2.Text = "Ghi lại"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Bghilai.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Bghilai.Location = New System.Drawing.Point(463, 386)
+        Me.Bghilai.Name = "Bghilai"
+        Me.Bghilai.Size = New System.Drawing.Size(75, 23)
+        Me.Bghilai.TabIndex = 192
+        Me.Bghilai.Text = "Ghi lại"
+        Me.Bghilai.UseVisualStyleBackColor = True
         '
         'tid
         '
@@ -1477,15 +1477,15 @@ Partial Class nhap
         Me.tid.TabIndex = 191
         Me.tid.Visible = False
         '
-        'Button1
+        'Bloc
         '
-        Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button1.Location = New System.Drawing.Point(211, 388)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(57, 23)
-        Me.Button1.TabIndex = 6
-        Me.Button1.Text = "Lọc"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Bloc.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Bloc.Location = New System.Drawing.Point(211, 388)
+        Me.Bloc.Name = "Bloc"
+        Me.Bloc.Size = New System.Drawing.Size(57, 23)
+        Me.Bloc.TabIndex = 6
+        Me.Bloc.Text = "Lọc"
+        Me.Bloc.UseVisualStyleBackColor = True
         '
         'ldv
         '
@@ -1495,15 +1495,15 @@ Partial Class nhap
         Me.ldv.Size = New System.Drawing.Size(62, 20)
         Me.ldv.TabIndex = 3
         '
-        'Label65
+        'Lmadv
         '
-        Me.Label65.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Label65.AutoSize = True
-        Me.Label65.Location = New System.Drawing.Point(67, 391)
-        Me.Label65.Name = "Label65"
-        Me.Label65.Size = New System.Drawing.Size(55, 13)
-        Me.Label65.TabIndex = 2
-        Me.Label65.Text = "Mã đơn vị"
+        Me.Lmadv.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Lmadv.AutoSize = True
+        Me.Lmadv.Location = New System.Drawing.Point(67, 391)
+        Me.Lmadv.Name = "Lmadv"
+        Me.Lmadv.Size = New System.Drawing.Size(55, 13)
+        Me.Lmadv.TabIndex = 2
+        Me.Lmadv.Text = "Mã đơn vị"
         '
         'bthungt
         '

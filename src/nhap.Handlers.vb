@@ -163,7 +163,7 @@ Partial Public Class nhap
         thung.Visible = True
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Bloc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bloc.Click
         ' Only the list is filtered; the record view still walks every row of the table. The grid
         ' lets go of the table while the filter changes, as in LoadData.
         dluoi.DataSource = Nothing
@@ -175,7 +175,7 @@ Partial Public Class nhap
         dluoi.DataSource = ds.Tables(_bang)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Bghilai_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bghilai.Click
         Dim DA As New OleDbDataAdapter(msql, con)
         Dim CB As New OleDbCommandBuilder(DA)
         ' An edit still open in a cell is ended first, so that it is saved too.
@@ -193,7 +193,7 @@ Partial Public Class nhap
         DA.Dispose()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Bxoadong_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bxoadong.Click
         If dluoi.CurrentRow Is Nothing OrElse dluoi.CurrentRow.IsNewRow Then Exit Sub
         XoaDong(dluoi.CurrentRow.Cells("id").Value)
     End Sub

@@ -68,12 +68,12 @@ Partial Public Class nhap
     Friend WithEvents TextBox64 As System.Windows.Forms.TextBox
     Friend WithEvents Label64 As System.Windows.Forms.Label
     Friend WithEvents thung As System.Windows.Forms.Panel
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Bxoadong As System.Windows.Forms.Button
+    Friend WithEvents Bghilai As System.Windows.Forms.Button
     Friend WithEvents tid As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Bloc As System.Windows.Forms.Button
     Friend WithEvents ldv As System.Windows.Forms.TextBox
-    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Lmadv As System.Windows.Forms.Label
     Friend WithEvents bthungt As System.Windows.Forms.Button
     Friend WithEvents dluoi As System.Windows.Forms.DataGridView
 

@@ -26,13 +26,13 @@ Public Class ListTests
         Dim f As nhap = MoForm("hdb20", 2, Ba)
         f.Bshowdata.PerformClick()
         f.ldv.Text = "0"
-        f.Button1.PerformClick()
+        f.Bloc.PerformClick()
         Assert.Equal("001:1.5 002:3 ", Luoi(f))
         f.ldv.Text = "9"
-        f.Button1.PerformClick()
+        f.Bloc.PerformClick()
         Assert.Equal("", Luoi(f))
         f.ldv.Text = ""
-        f.Button1.PerformClick()
+        f.Bloc.PerformClick()
         Assert.Equal("001:1.5 002:3 101:5 ", Luoi(f))
         f.Close()
     End Sub
@@ -44,14 +44,14 @@ Public Class ListTests
         f.dluoi.CurrentCell = f.dluoi.Rows(1).Cells("d2")
         f.dluoi.BeginEdit(True)
         f.dluoi.EditingControl.Text = "8"
-        f.Button2.PerformClick()
+        f.Bghilai.PerformClick()
         Assert.Equal("001:1.5:2.0 002:3.0:8.0 101:5.0:6.0", Bang())
         Assert.Equal("001:1.5 002:3 101:5 ", Luoi(f))
         ' An id that another row holds is refused, and the data file still takes what comes next.
         f.dluoi.Rows(1).Cells("id").Value = 1
-        Assert.ThrowsAny(Of Exception)(Sub() f.Button2.PerformClick())
+        Assert.ThrowsAny(Of Exception)(Sub() f.Bghilai.PerformClick())
         f.dluoi.CurrentCell = f.dluoi.Rows(0).Cells("dv")
-        f.Button3.PerformClick()
+        f.Bxoadong.PerformClick()
         Assert.Equal("002:3.0:8.0 101:5.0:6.0", Bang())
         f.Close()
     End Sub
@@ -61,7 +61,7 @@ Public Class ListTests
         Dim f As nhap = MoForm("hdb20", 2, Ba)
         f.Bshowdata.PerformClick()
         f.dluoi.CurrentCell = f.dluoi.Rows(1).Cells("dv")
-        f.Button3.PerformClick()
+        f.Bxoadong.PerformClick()
         Assert.Equal("001:1.5 101:5 ", Luoi(f))
         Assert.Equal("001:1.5:2.0 101:5.0:6.0", Bang())
         f.Close()
@@ -73,7 +73,7 @@ Public Class ListTests
         f.Last.PerformClick()
         f.Bshowdata.PerformClick()
         f.dluoi.CurrentCell = f.dluoi.Rows(2).Cells("dv")
-        f.Button3.PerformClick()
+        f.Bxoadong.PerformClick()
         f.bthungt.PerformClick()
         Assert.False(f.thung.Visible)
         Assert.Equal("002|3", f.dv.Text & "|" & Hop(f, 1).Text)
