@@ -3,7 +3,7 @@ Partial Public Class nhap
     Inherits System.Windows.Forms.Form
 
     Private Sub nhap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim DA As New OleDbDataAdapter
+        Dim DA As OleDbDataAdapter
         ' The first two letters of _bang pick the title. Any other prefix leaves the title
         ' unchanged.
         If Mid(_bang, 1, 2) = "hd" Then Me.Text = "Thống kê cấp huyện"

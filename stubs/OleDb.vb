@@ -59,9 +59,6 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataAdapter
         Friend ReadOnly Inner As Mono.Data.Sqlite.SqliteDataAdapter
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
             Inner = New Mono.Data.Sqlite.SqliteDataAdapter(selectCommandText, selectConnection.Inner)
         End Sub
@@ -75,7 +72,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Sub Dispose()
-            If Inner IsNot Nothing Then Inner.Dispose()
+            Inner.Dispose()
         End Sub
     End Class
 
